@@ -11,6 +11,8 @@ Public Class frmMain
 		InitializeComponent()
 
 		'Add any initialization after the InitializeComponent() call
+		' Seeds Rnd from the clock, so each start draws other codes.
+		Randomize()
 	End Sub
 
 	Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
@@ -27,8 +29,8 @@ Public Class frmMain
 		Dim vars1 As Integer
 
 		' Rnd returns a value from 0 up to but not including 1, so this gives a whole number from
-		' 1 to 36. For example, 0.27 * 36 + 1 = 10.72, and Int makes that 10, which shows "A".
-		vars1 = Int(Rnd() * 36 + 1)
+		' 1 to 35. For example, 0.27 * 35 + 1 = 10.45, and Int makes that 10, which shows "A".
+		vars1 = Int(Rnd() * 35 + 1)
 		' Draws 1 to 9 map to the digits "1" to "9", and draws 10 to 35 map to "A" to "Z" in
 		' order. The same table is repeated in char2 to char6.
 		If vars1 = 1 Then c1.Text = "1"
@@ -72,7 +74,7 @@ Public Class frmMain
 	Private Sub char2(ByVal sender As Object, ByVal e As System.EventArgs)
 		Dim vars2 As Integer
 
-		vars2 = Int(Rnd() * 36 + 1)
+		vars2 = Int(Rnd() * 35 + 1)
 		If vars2 = 1 Then c2.Text = "1"
 		If vars2 = 2 Then c2.Text = "2"
 		If vars2 = 3 Then c2.Text = "3"
@@ -114,7 +116,7 @@ Public Class frmMain
 	Private Sub char3(ByVal sender As Object, ByVal e As System.EventArgs)
 		Dim vars3 As Integer
 
-		vars3 = Int(Rnd() * 36 + 1)
+		vars3 = Int(Rnd() * 35 + 1)
 		If vars3 = 1 Then c3.Text = "1"
 		If vars3 = 2 Then c3.Text = "2"
 		If vars3 = 3 Then c3.Text = "3"
@@ -156,7 +158,7 @@ Public Class frmMain
 	Private Sub char4(ByVal sender As Object, ByVal e As System.EventArgs)
 		Dim vars4 As Integer
 
-		vars4 = Int(Rnd() * 36 + 1)
+		vars4 = Int(Rnd() * 35 + 1)
 		If vars4 = 1 Then c4.Text = "1"
 		If vars4 = 2 Then c4.Text = "2"
 		If vars4 = 3 Then c4.Text = "3"
@@ -198,7 +200,7 @@ Public Class frmMain
 	Private Sub char5(ByVal sender As Object, ByVal e As System.EventArgs)
 		Dim vars5 As Integer
 
-		vars5 = Int(Rnd() * 36 + 1)
+		vars5 = Int(Rnd() * 35 + 1)
 		If vars5 = 1 Then c5.Text = "1"
 		If vars5 = 2 Then c5.Text = "2"
 		If vars5 = 3 Then c5.Text = "3"
@@ -240,7 +242,7 @@ Public Class frmMain
 	Private Sub char6(ByVal sender As Object, ByVal e As System.EventArgs)
 		Dim vars6 As Integer
 
-		vars6 = Int(Rnd() * 36 + 1)
+		vars6 = Int(Rnd() * 35 + 1)
 		If vars6 = 1 Then c6.Text = "1"
 		If vars6 = 2 Then c6.Text = "2"
 		If vars6 = 3 Then c6.Text = "3"

@@ -17,11 +17,29 @@ Public Class FormJobsTests
 	<Fact>
 	Public Sub NewFillsTheLabelsAndTheCode()
 		Using form = Shown()
-			Click(form, "btnNew")
-			Dim labels = String.Concat(From i In {1, 2, 3, 4, 5, 6} Select form.Controls("c" & i).Text)
-			Assert.Matches("^[1-9A-Z]{3}-[1-9A-Z]{3}$", form.Controls("txtOut").Text)
-			Assert.Equal(labels.Insert(3, "-"), form.Controls("txtOut").Text)
+			' Each click draws all six labels anew: none may keep the text it had before.
+			For n = 1 To 100
+				For i = 1 To 6
+					form.Controls("c" & i).Text = ""
+				Next
+				Click(form, "btnNew")
+				Dim labels = String.Concat(From i In {1, 2, 3, 4, 5, 6} Select form.Controls("c" & i).Text)
+				Assert.Matches("^[1-9A-Z]{3}-[1-9A-Z]{3}$", form.Controls("txtOut").Text)
+				Assert.Equal(labels.Insert(3, "-"), form.Controls("txtOut").Text)
+			Next
 		End Using
+		' Each start seeds Rnd anew: Rnd(-1) sets it to one fixed state, as every fresh run finds
+		' it, and two starts from that state still draw different first codes.
+		Dim firstCodes As New List(Of String)
+		For n = 1 To 2
+			Rnd(-1)
+			System.Threading.Thread.Sleep(100)
+			Using form = Shown()
+				Click(form, "btnNew")
+				firstCodes.Add(form.Controls("txtOut").Text)
+			End Using
+		Next
+		Assert.NotEqual(firstCodes(0), firstCodes(1))
 	End Sub
 
 	<Fact>
